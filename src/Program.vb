@@ -12,12 +12,11 @@ Public Class Program
             Dim boşluk = " "
             Dim secim, bosluk_yeri, rakam2, rakam3, rakam4, rakam5, rakam6, rakam7, rakam8, rakam9, rakam10
             secim = TCKimlikNoText.SelectionStart + TCKimlikNoText.SelectionLength
-            ' InStr needs a start of 1 or more. A caret at 0 or at the end is moved to 1 so the
-            ' space search covers the whole text.
+            ' The space search starts at 1, wherever the caret is, so it covers the whole text.
             If secim = 0 Or secim = Len(TCKimlikNoText.Text) Then
                 secim = 1
             End If
-            bosluk_yeri = InStr(secim, TCKimlikNoText.Text, boşluk, CompareMethod.Text)
+            bosluk_yeri = InStr(1, TCKimlikNoText.Text, boşluk, CompareMethod.Text)
             If bosluk_yeri = 0 Then
                 ' Only exactly 11 characters reach the check. Any other length shows the
                 ' blank-space message.
@@ -36,10 +35,10 @@ Public Class Program
                     TC10dogrulama2.Text = Val(rakam1) + Val(rakam3) + Val(rakam5) + Val(rakam7) + Val(rakam9)
                     TC10dogrulama3.Text = Val(TC10dogrulama2.Text) * 7
                     TC10dogrulama.Text = Val(TC10dogrulama3.Text) - Val(TC10dogrulama1.Text)
-                    ' The tenth digit is the last digit of (7 × odd-position sum − even-position
-                    ' sum). For example, odd sum 20 and even sum 12 give 140 − 12 = 128, so the
-                    ' digit is 8.
-                    rakam10 = Mid(TC10dogrulama.Text, TC10dogrulama.TextLength, 1)
+                    ' The tenth digit is (7 × odd-position sum − even-position sum) modulo 10,
+                    ' counted from 0 up to 9 also when the difference is negative. For example,
+                    ' 140 − 12 = 128 gives 8, and 7 − 36 = −29 gives 1.
+                    rakam10 = CStr((Val(TC10dogrulama.Text) Mod 10 + 10) Mod 10)
                     TC11dogrulama.Text = Val(rakam1) + Val(rakam2) + Val(rakam3) + Val(rakam4) + Val(rakam5) + Val(rakam6) + Val(rakam7) + Val(rakam8) + Val(rakam9) + Val(rakam10)
                     Dim rakam11
                     ' The eleventh digit is the last digit of the sum of the first ten. For

@@ -45,6 +45,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub Doğrula_numarayı_denetler()
         Doğrula("12345678950", Color.Green, "Yazdığınız TC Kimlik No doğrudur.")
+        Doğrula("19090909018", Color.Green, "Yazdığınız TC Kimlik No doğrudur.")
         Doğrula("12345678951", Color.Red, "Yazdığınız TC Kimlik No yanlıştır.")
         Doğrula("01234567890", Color.Red, "TC Kimlik No kısmında ilk rakam 0 olamaz!")
         Doğrula("12345", Color.Red, "TC Kimlik No kısmında boşluk bırakılamaz!")
