@@ -12,10 +12,10 @@ Public Class Program
             Dim boşluk = " "
             Dim secim, bosluk_yeri, rakam2, rakam3, rakam4, rakam5, rakam6, rakam7, rakam8, rakam9, rakam10
             secim = TCKimlikNoText.SelectionStart + TCKimlikNoText.SelectionLength
-            ' The space search starts at 1, wherever the caret is, so it covers the whole text.
             If secim = 0 Or secim = Len(TCKimlikNoText.Text) Then
                 secim = 1
             End If
+            ' The space search starts at 1, wherever the caret is, so it covers the whole text.
             bosluk_yeri = InStr(1, TCKimlikNoText.Text, boşluk, CompareMethod.Text)
             If bosluk_yeri = 0 Then
                 ' Only exactly 11 characters reach the check. Any other length shows the
