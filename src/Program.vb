@@ -20,7 +20,7 @@ Public Class Program
             If bosluk_yeri = 0 Then
                 ' Only exactly 11 characters reach the check. Any other length shows the
                 ' blank-space message.
-                If "11" = Len(TCKimlikNoText.Text) Then
+                If Len(TCKimlikNoText.Text) = 11 Then
                     rakam1 = Mid(TCKimlikNoText.Text, 1, 1)
                     rakam2 = Mid(TCKimlikNoText.Text, 2, 1)
                     rakam3 = Mid(TCKimlikNoText.Text, 3, 1)
